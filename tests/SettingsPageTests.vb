@@ -63,19 +63,19 @@ Public Class SettingsPageTests
 
     <Fact>
     Public Sub SavedAddressIsInForceAtTheNextStart()
-        UiThread.Run(Sub()
-                         Dim Page = OpenPage2()
-                         Page.ControllerAddress.Text = "127.0.0.9"
-                         Page.IPButton1.PerformClick()
-                         Try
-                             ' The application framework saves the settings on exit; the next start reads them anew.
-                             My.Settings.Save()
-                             Assert.Equal("127.0.0.9", New My.MySettings().MP3300iecIpAddress)
-                         Finally
-                             OpenPage2().ControllerAddress.Text = "127.0.0.1"
-                             My.Forms.Page2.IPButton1.PerformClick()
-                             My.Settings.Save()
-                         End Try
-                     End Sub)
+        ' A start that reads both addresses, as MainForm does, and changes one of them.
+        Dim ThisStart As New My.MySettings()
+        Dim VipaAddress = ThisStart.VIPAIpAddress
+        ThisStart.MP3300iecIpAddress = "127.0.0.9"
+        Try
+            ' The application framework saves the settings on exit; the next start reads them anew.
+            ThisStart.Save()
+            Dim NextStart As New My.MySettings()
+            Assert.Equal("127.0.0.9", NextStart.MP3300iecIpAddress)
+            Assert.Equal(VipaAddress, NextStart.VIPAIpAddress)
+        Finally
+            ThisStart.MP3300iecIpAddress = "127.0.0.1"
+            ThisStart.Save()
+        End Try
     End Sub
 End Class

@@ -33,6 +33,15 @@ Namespace My
             End Get
         End Property
 
+        ' Mono saves a setting that still holds its DefaultSettingValue as an empty value, so that the
+        ' next start would find no address; setting each value to itself makes it save the value.
+        Protected Overrides Sub OnSettingsSaving(sender As Object, e As Global.System.ComponentModel.CancelEventArgs)
+            For Each Value As Global.System.Configuration.SettingsPropertyValue In PropertyValues
+                Value.PropertyValue = Value.PropertyValue
+            Next
+            MyBase.OnSettingsSaving(sender, e)
+        End Sub
+
         <Global.System.Configuration.UserScopedSettingAttribute(),
          Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.2")>
         Public Property VIPAIpAddress() As String
