@@ -36,11 +36,11 @@ Public Class ButtonTests
     <Fact>
     Public Sub ToggleWritesTheOppositeOfTheCoil()
         UiThread.Run(Sub()
-                         Dim ServoOnZ = ShowMainForm().BasicButton32
-                         ServoOnZ.PerformClick()
-                         Assert.Equal(1, Controller.GetValue("00021"))
-                         ServoOnZ.PerformClick()
-                         Assert.Equal(0, Controller.GetValue("00021"))
+                         Dim ControlPower = ShowMainForm().BasicButton12
+                         ControlPower.PerformClick()
+                         Assert.Equal(1, Coupler.GetValue("00010"))
+                         ControlPower.PerformClick()
+                         Assert.Equal(0, Coupler.GetValue("00010"))
                      End Sub)
     End Sub
 
