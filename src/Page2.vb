@@ -44,7 +44,7 @@ Public Class Page2
         ChangeForm.PasswordChar = False
         ChangeForm.PLCAddressVisible = ""
 
-        If IPAddress.TryParse(VipaAddress.Text, VIPAIPAddress) Then
+        If IPAddress.TryParse(VipaAddress.Text, VIPAIPAddress) AndAlso VIPAIPAddress.AddressFamily = Sockets.AddressFamily.InterNetwork AndAlso VIPAIPAddress.ToString() = VipaAddress.Text Then
 
             'Set VIPA IP address and preserve the setting in file "My Settings" namespace...
             MainForm.VIPA_IM0531MT00.IPAddress = VipaAddress.Text
@@ -61,7 +61,7 @@ Public Class Page2
 
         ' Checked even when the VIPA entry failed, so every bad box turns red and a valid
         ' controller address is still saved.
-        If IPAddress.TryParse(ControllerAddress.Text, ControllerIPAddress) Then
+        If IPAddress.TryParse(ControllerAddress.Text, ControllerIPAddress) AndAlso ControllerIPAddress.AddressFamily = Sockets.AddressFamily.InterNetwork AndAlso ControllerIPAddress.ToString() = ControllerAddress.Text Then
             'Set Controller - MPiec address and preserve the setting in file "My Settings" namespace...
             MainForm.MP3300iec.IPAddress = ControllerAddress.Text
             ControllerAddress.Text = MainForm.MP3300iec.IPAddress                                       'Assign ControllerAddress text box to contain the IP address

@@ -45,6 +45,15 @@ Public Class SettingsPageTests
                          Assert.Equal("Invalid IP", Page.WarningLabel.Text)
                          Assert.True(Page.Visible)
                          Assert.Equal("127.0.0.1", My.Forms.MainForm.MP3300iec.IPAddress)
+                         ' A bare number or an IPv6 address is no address for either device.
+                         Page.ControllerAddress.Text = "1"
+                         Page.VipaAddress.Text = "::1"
+                         Page.IPButton1.PerformClick()
+                         Assert.Equal(Color.Red, Page.ControllerAddress.BackColor)
+                         Assert.Equal(Color.Red, Page.VipaAddress.BackColor)
+                         Assert.True(Page.Visible)
+                         Assert.Equal("127.0.0.1", My.Settings.MP3300iecIpAddress)
+                         Assert.Equal("127.0.0.2", My.Settings.VIPAIpAddress)
                          Page.Close()
                          Assert.True(My.Forms.MainForm.Visible)
                      End Sub)
